@@ -16,7 +16,8 @@ Public Class Form1Tests
         Environment.SetEnvironmentVariable("ALSA_CONFIG_PATH", Config)
         Form = New Form1()
         Form.Show()
-        Application.DoEvents()
+        ' Lets the window manager map and place the window before a test starts.
+        Soon(Function() False, 0.3)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -36,6 +37,7 @@ Public Class Form1Tests
 
     Private Sub Drag(Handler As String, X As Integer, Y As Integer)
         Cursor.Position = New Point(X, Y)
+        Soon(Function() Control.MousePosition = Cursor.Position)
         Raise("Move_picturebox", Handler, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
     End Sub
 
@@ -58,8 +60,8 @@ Public Class Form1Tests
     End Function
 
     ' Waits up to two seconds for what the window or the sound device does in the background.
-    Private Function Soon(Condition As Func(Of Boolean)) As Boolean
-        Dim Until As Date = Now.AddSeconds(2)
+    Private Function Soon(Condition As Func(Of Boolean), Optional Seconds As Double = 2) As Boolean
+        Dim Until As Date = Now.AddSeconds(Seconds)
         While Not Condition() AndAlso Now < Until
             Application.DoEvents()
             Threading.Thread.Sleep(50)
@@ -76,9 +78,11 @@ Public Class Form1Tests
         Assert.Same(GetType(Form1), GetType(Form1).Assembly.EntryPoint.DeclaringType)
         Assert.Equal("Poker Heads-up Calculator", Form.Text)
         Assert.Equal(FormBorderStyle.None, Form.FormBorderStyle)
+        ' Where the window stands on the screen, as X reports it.
         Dim Area As Rectangle = Screen.PrimaryScreen.WorkingArea
-        Assert.InRange(Form.Left, Area.Left + (Area.Width - Form.Width) \ 2 - 2, Area.Left + (Area.Width - Form.Width) \ 2 + 2)
-        Assert.InRange(Form.Top, Area.Top + (Area.Height - Form.Height) \ 2 - 2, Area.Top + (Area.Height - Form.Height) \ 2 + 2)
+        Dim Place As Point = Form.PointToScreen(Point.Empty)
+        Assert.InRange(Place.X, Area.Left + (Area.Width - Form.Width) \ 2 - 2, Area.Left + (Area.Width - Form.Width) \ 2 + 2)
+        Assert.InRange(Place.Y, Area.Top + (Area.Height - Form.Height) \ 2 - 2, Area.Top + (Area.Height - Form.Height) \ 2 + 2)
         Assert.Equal("85 %", Shown_Value())
         Assert.Equal(Color.DodgerBlue, Form.Controls("LValue").ForeColor)
         Assert.Equal(Color.Yellow, Back("L1A"))
@@ -186,7 +190,7 @@ Public Class Form1Tests
         Drag("OnMouseMove", 330, 320)
         Drag("OnMouseMove", 340, 310)
         Drag("OnMouseUp", 340, 310)
-        Assert.Equal(New Point(Start.X + 40, Start.Y + 10), Form.Location)
+        Assert.True(Soon(Function() Form.Location = New Point(Start.X + 40, Start.Y + 10)), Form.Location.ToString())
     End Sub
 
     <Fact>
