@@ -59,7 +59,7 @@ Public Class Form1Tests
         Return Icon.GetPixel(0, 0)
     End Function
 
-    ' Waits up to two seconds for what the window or the sound device does in the background.
+    ' Waits, two seconds unless told otherwise, for what the window or the sound device does in the background.
     Private Function Soon(Condition As Func(Of Boolean), Optional Seconds As Double = 2) As Boolean
         Dim Until As Date = Now.AddSeconds(Seconds)
         While Not Condition() AndAlso Now < Until
