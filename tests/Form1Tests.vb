@@ -6,14 +6,17 @@ Public Class Form1Tests
     Implements IDisposable
 
     ' The sound device for these tests is ALSA's file plugin: opening it to play creates this file.
-    Private ReadOnly Sound_File As String = IO.Path.Combine(IO.Path.GetTempPath(), "phc-tests-sound.raw")
+    Private Shared ReadOnly Sound_File As String = IO.Path.Combine(IO.Path.GetTempPath(), "phc-tests-sound.raw")
     Private ReadOnly Form As Form1
 
-    Public Sub New()
+    Shared Sub New()
         Dim Config As String = IO.Path.Combine(IO.Path.GetTempPath(), "phc-tests-asound.conf")
         IO.File.WriteAllText(Config, "</usr/share/alsa/alsa.conf>" & vbLf &
             "pcm.!default { type file slave.pcm ""null"" file """ & Sound_File & """ format ""raw"" }" & vbLf)
         Environment.SetEnvironmentVariable("ALSA_CONFIG_PATH", Config)
+    End Sub
+
+    Public Sub New()
         Form = New Form1()
         Form.Show()
         ' Lets the window manager map and place the window before a test starts.
@@ -81,8 +84,9 @@ Public Class Form1Tests
         ' Where the window stands on the screen, as X reports it.
         Dim Area As Rectangle = Screen.PrimaryScreen.WorkingArea
         Dim Place As Point = Form.PointToScreen(Point.Empty)
-        Assert.InRange(Place.X, Area.Left + (Area.Width - Form.Width) \ 2 - 2, Area.Left + (Area.Width - Form.Width) \ 2 + 2)
-        Assert.InRange(Place.Y, Area.Top + (Area.Height - Form.Height) \ 2 - 2, Area.Top + (Area.Height - Form.Height) \ 2 + 2)
+        Dim Centred As New Point(Area.Left + (Area.Width - Form.Width) \ 2, Area.Top + (Area.Height - Form.Height) \ 2)
+        Assert.InRange(Place.X, Centred.X - 2, Centred.X + 2)
+        Assert.InRange(Place.Y, Centred.Y - 2, Centred.Y + 2)
         Assert.Equal("85 %", Shown_Value())
         Assert.Equal(Color.DodgerBlue, Form.Controls("LValue").ForeColor)
         Assert.Equal(Color.Yellow, Back("L1A"))
