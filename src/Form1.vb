@@ -7,7 +7,7 @@ Public Class Form1
     ''' </summary>
     Private Var_Value As Integer    'Numero da scrivere sul display
     Private Var_Col_1 As String     'Carta 1
-    Private Var_col_2 As String     'Carta 2
+    Private Var_Col_2 As String     'Carta 2
     Private Var_Color As Boolean    'Suited = True
     Private Var_Sound As Boolean    'Suono = TRUE
 
@@ -395,7 +395,7 @@ Public Class Form1
     Private Sub Recalculate_Value()
 
         Dim Var_Good As String = ""
-        Dim Var_pos1 As Integer = 0
+        Dim Var_Pos1 As Integer = 0
         Dim Var_Pos2 As Integer = 0
         Dim Var_Cards As String = "AKQJT98765432"
 
@@ -407,14 +407,14 @@ Public Class Form1
 
         ' IndexOf returns -1 for a rank that is not in Var_Cards. The check below then skips the
         ' lookup and the value stays 0.
-        Var_pos1 = Var_Cards.IndexOf(Var_Col_1)
+        Var_Pos1 = Var_Cards.IndexOf(Var_Col_1)
         Var_Pos2 = Var_Cards.IndexOf(Var_Col_2)
 
-        If Var_pos1 >= 0 And Var_Pos2 >= 0 Then
+        If Var_Pos1 >= 0 And Var_Pos2 >= 0 Then
 
             ' Ranks are put in table order, higher card first, so "5" then "A" and "A" then "5"
             ' both give the key "A5". A pair gives the same two-letter key on either branch.
-            If Var_pos1 < Var_Pos2 Then
+            If Var_Pos1 < Var_Pos2 Then
                 Var_Good = Var_Col_1 & Var_Col_2
             Else
                 Var_Good = Var_Col_2 & Var_Col_1
