@@ -792,7 +792,7 @@ Public Class Form1
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub Move_Screen_Button_picturebox_MouseDown(sender As Object, e As EventArgs) Handles Move_picturebox.MouseDown
+    Private Sub Move_picturebox_MouseDown(sender As Object, e As EventArgs) Handles Move_picturebox.MouseDown
 
         Var_Player_Normal_Screen_Moving = True
         ' Screen coordinates from MousePosition are used instead of the event's control
@@ -803,7 +803,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Move_Screen_Button_picturebox_MouseUp(sender As Object, e As EventArgs) Handles Move_picturebox.MouseUp
+    Private Sub Move_picturebox_MouseUp(sender As Object, e As EventArgs) Handles Move_picturebox.MouseUp
 
         ' Ends the drag. Later moves over the icon leave the form where it is.
         Var_Player_Normal_Screen_Moving = False
