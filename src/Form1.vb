@@ -12,11 +12,11 @@ Public Class Form1
     Private Var_Sound As Boolean    'Suono = TRUE
 
     'Variabili per il movimento della Form
-    Private Var_Player_Normal_Screen_X As Integer
-    Private Var_Player_Normal_Screen_Y As Integer
-    Private Var_Player_Normal_Screen_Moving As Boolean = False 'True = Carta sospesa sul giocatore
-    Private Var_Player_Normal_Screen_Moving_X As Integer 'Indica il punto di origine del movimento
-    Private Var_Player_Normal_Screen_Moving_Y As Integer 'Indica il punto di origine del movimento
+    Private Var_Form_Screen_X As Integer
+    Private Var_Form_Screen_Y As Integer
+    Private Var_Form_Moving As Boolean = False 'True = Form trascinata con il mouse
+    Private Var_Form_Moving_X As Integer 'Indica il punto di origine del movimento
+    Private Var_Form_Moving_Y As Integer 'Indica il punto di origine del movimento
 
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -35,8 +35,8 @@ Public Class Form1
         Recalculate_Value()
 
         'Ricenra della schermata
-        Var_Player_Normal_Screen_X = My.Computer.Screen.WorkingArea.Left + Int(My.Computer.Screen.WorkingArea.Size.Width / 2 - Me.Width / 2)
-        Var_Player_Normal_Screen_Y = My.Computer.Screen.WorkingArea.Top + Int(My.Computer.Screen.WorkingArea.Size.Height / 2 - Me.Height / 2)
+        Var_Form_Screen_X = My.Computer.Screen.WorkingArea.Left + Int(My.Computer.Screen.WorkingArea.Size.Width / 2 - Me.Width / 2)
+        Var_Form_Screen_Y = My.Computer.Screen.WorkingArea.Top + Int(My.Computer.Screen.WorkingArea.Size.Height / 2 - Me.Height / 2)
 
         'Ricercal l'icona del suono
         Var_Sound = True
@@ -794,35 +794,35 @@ Public Class Form1
 
     Private Sub Move_picturebox_MouseDown(sender As Object, e As EventArgs) Handles Move_picturebox.MouseDown
 
-        Var_Player_Normal_Screen_Moving = True
+        Var_Form_Moving = True
         ' Screen coordinates from MousePosition are used instead of the event's control
         ' coordinates. The icon moves with the form, so its own coordinates would shift during the
         ' drag.
-        Var_Player_Normal_Screen_Moving_X = MousePosition.X
-        Var_Player_Normal_Screen_Moving_Y = MousePosition.Y
+        Var_Form_Moving_X = MousePosition.X
+        Var_Form_Moving_Y = MousePosition.Y
 
     End Sub
 
     Private Sub Move_picturebox_MouseUp(sender As Object, e As EventArgs) Handles Move_picturebox.MouseUp
 
         ' Ends the drag. Later moves over the icon leave the form where it is.
-        Var_Player_Normal_Screen_Moving = False
+        Var_Form_Moving = False
 
     End Sub
 
     Private Sub Move_picturebox_MouseMove(sender As Object, e As EventArgs) Handles Move_picturebox.MouseMove
 
         ' Without a MouseDown first the flag is False, and moving over the icon does nothing.
-        If Var_Player_Normal_Screen_Moving Then
+        If Var_Form_Moving Then
 
-            Me.Location = New Point(Me.Location.X + (MousePosition.X - Var_Player_Normal_Screen_Moving_X), Me.Location.Y + (MousePosition.Y - Var_Player_Normal_Screen_Moving_Y))
+            Me.Location = New Point(Me.Location.X + (MousePosition.X - Var_Form_Moving_X), Me.Location.Y + (MousePosition.Y - Var_Form_Moving_Y))
             ' The reference point moves to the current cursor after each step, so the next event
             ' applies only the new change. For example, a cursor going from 100 to 105 moves the
             ' form 5 pixels right, once.
-            Var_Player_Normal_Screen_Moving_X = MousePosition.X
-            Var_Player_Normal_Screen_Moving_Y = MousePosition.Y
-            Var_Player_Normal_Screen_X = Me.Location.X
-            Var_Player_Normal_Screen_Y = Me.Location.Y
+            Var_Form_Moving_X = MousePosition.X
+            Var_Form_Moving_Y = MousePosition.Y
+            Var_Form_Screen_X = Me.Location.X
+            Var_Form_Screen_Y = Me.Location.Y
 
         End If
 
