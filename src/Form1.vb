@@ -394,7 +394,7 @@ Public Class Form1
     ''' </summary>
     Private Sub Recalculate_Value()
 
-        Dim Var_Good As String = ""
+        Dim Var_Hand As String = ""
         Dim Var_Pos1 As Integer = 0
         Dim Var_Pos2 As Integer = 0
         Dim Var_Cards As String = "AKQJT98765432"
@@ -415,16 +415,16 @@ Public Class Form1
             ' Ranks are put in table order, higher card first, so "5" then "A" and "A" then "5"
             ' both give the key "A5". A pair gives the same two-letter key on either branch.
             If Var_Pos1 < Var_Pos2 Then
-                Var_Good = Var_Col_1 & Var_Col_2
+                Var_Hand = Var_Col_1 & Var_Col_2
             Else
-                Var_Good = Var_Col_2 & Var_Col_1
+                Var_Hand = Var_Col_2 & Var_Col_1
             End If
 
             ' The suited table has no pairs. Test_Color clears Var_Color whenever both ranks
             ' match, so pairs always reach the offsuit table below.
             If Var_Color = True Then
 
-                Select Case Var_Good
+                Select Case Var_Hand
 
                     Case "AK"
                         Var_Value = 68
@@ -587,7 +587,7 @@ Public Class Form1
 
             Else
 
-                Select Case Var_Good
+                Select Case Var_Hand
 
                     Case "AA"
                         Var_Value = 85
